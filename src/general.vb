@@ -22,6 +22,10 @@ Public Class general
             Switch_sleep.on_off = 0
             Switch_sleep.one_to_four = 1
         End If
+
+        ' The designer's 60 is set before Load; show the saved minutes, then save the user's changes.
+        NumericUpDown1.Value = My.Settings.INACTIV / 60
+        AddHandler NumericUpDown1.ValueChanged, AddressOf NumericUpDown1_ValueChanged
     End Sub
 
     ''' <summary>
@@ -48,7 +52,7 @@ Public Class general
         End Select
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown1.ValueChanged
+    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs)
         ' Stored in seconds: the box allows 5 to 240 minutes in steps of 5, so 60 minutes saves
         ' 3600.
         My.Settings.INACTIV = NumericUpDown1.Value * 60
