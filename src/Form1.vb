@@ -6,7 +6,6 @@ Public Class Form1
     Friend idle As Integer
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Location = New Point(0, 0)
         Size = My.Computer.Screen.Bounds.Size
         ' The same rule as personalize_Load: an empty path means the built-in picture.
         If My.Settings.Back = "" Then

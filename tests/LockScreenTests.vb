@@ -6,12 +6,13 @@ Public Class LockScreenTests
         Dim lock = My.Forms.Form1
         lock.Show()
         lock.lbl_hour.Text = ""
+        Dim before = Now.Hour & ":" & Now.Minute.ToString("00")
         Pump(Function() lock.lbl_hour.Text <> "")
 
         Assert.Equal(New Point(0, 0), lock.Location)
         Assert.Equal(Screen.PrimaryScreen.Bounds.Size, lock.Size)
         Assert.Equal(Colour(My.Resources.LOCK), Colour(lock.BackgroundImage))
-        Assert.Equal(Now.Hour & ":" & Now.Minute.ToString("00"), lock.lbl_hour.Text)
+        Assert.Contains(lock.lbl_hour.Text, {before, Now.Hour & ":" & Now.Minute.ToString("00")})
         Assert.Equal(Date.Today.ToLongDateString, lock.lbl_date.Text)
         Assert.Equal(Color.White, lock.lbl_date.ForeColor)
         Assert.True(lock.TopMost)
