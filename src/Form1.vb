@@ -7,8 +7,8 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Size = My.Computer.Screen.Bounds.Size
-        ' The same rule as personalize_Load: an empty path means the built-in picture.
-        If My.Settings.Back = "" Then
+        ' The same rule as personalize_Load: an empty path, or a picture no longer there, means the built-in one.
+        If My.Settings.Back = "" OrElse Not IO.File.Exists(My.Settings.Back) Then
             BackgroundImage = My.Resources.LOCK
         Else
             BackgroundImage = Image.FromFile(My.Settings.Back)

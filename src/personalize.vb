@@ -5,7 +5,7 @@ Public Class personalize
         lbl_date.ForeColor = Color.White
         ' 385 * 0.875 is 336.875, which rounds to 337 when stored in the integer Height.
         preview.Height = 385 * 0.875
-        If My.Settings.Back = "" Then
+        If My.Settings.Back = "" OrElse Not IO.File.Exists(My.Settings.Back) Then
             preview.BackgroundImage = My.Resources.LOCK
         Else
             preview.BackgroundImage = Image.FromFile(My.Settings.Back)
@@ -18,8 +18,13 @@ Public Class personalize
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         My.Settings.Back = OpenFileDialog1.FileName
+        ' The pictures shown before are let go, and with them the lock they hold on their files.
+        Dim shown() As Image = {preview.BackgroundImage, Form1.BackgroundImage}
         preview.BackgroundImage = Image.FromFile(My.Settings.Back)
-        Form1.BackgroundImage = Image.FromFile(My.Settings.Back)
+        Form1.BackgroundImage = preview.BackgroundImage
+        For Each picture As Image In shown
+            picture.Dispose()
+        Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -53,6 +53,16 @@ Public Class SettingsTests
             Assert.Equal(Color.Red.ToArgb, Colour(nextStart.BackgroundImage).ToArgb)
         End Using
 
+        ' The saved picture is gone: Settings still opens and the next start still starts, with the built-in picture.
+        File.Delete(picture)
+        Raise(My.Forms.Settings.PictureBox1, "OnClick", EventArgs.Empty)
+        page = OpenSettings().Personalize1
+        Assert.Equal(Colour(My.Resources.LOCK), Colour(page.preview.BackgroundImage))
+        Using nextStart As New Form1
+            nextStart.Show()
+            Assert.Equal(Colour(My.Resources.LOCK), Colour(nextStart.BackgroundImage))
+        End Using
+
         page.Button2.PerformClick()
         Assert.Equal("", My.Settings.Back)
         Assert.Equal(Colour(My.Resources.LOCK), Colour(page.preview.BackgroundImage))
