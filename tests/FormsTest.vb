@@ -4,7 +4,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Base of the tests: starts each from the default settings and closes the forms it opened.
-''' Nothing here saves My.Settings, so the user's own settings are left alone.
+''' Only the exit save test saves My.Settings, into the tests' own settings file: the program's are left alone.
 ''' </summary>
 Public MustInherit Class FormsTest
     Implements IDisposable

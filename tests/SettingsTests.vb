@@ -1,5 +1,7 @@
 Imports System.ComponentModel
+Imports System.Configuration
 Imports System.IO
+Imports System.Reflection
 
 Public Class SettingsTests
     Inherits FormsTest
@@ -95,6 +97,20 @@ Public Class SettingsTests
         Assert.Equal(1, page.Switch_hibernate.on_off)
         Assert.Equal(0, page.Switch_sleep.on_off)
         Assert.Equal("On", page.lbl_sleep.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExitSave_WritesTheDefaultsThatTheNextStartReadsBack()
+        ' A first start that closes with Settings never opened: every setting still at its default.
+        My.Settings.PropertyValues.Clear()
+        For Each setting As SettingsProperty In My.Settings.Properties
+            My.Settings.PropertyValues.Add(New SettingsPropertyValue(setting))
+        Next
+        GetType(My.MySettings).GetMethod("AutoSaveSettings", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {Nothing, EventArgs.Empty})
+
+        Dim nextStart As New My.MySettings()
+        Assert.Equal({"", "TRUE", "FALSE"}, {nextStart.Back, nextStart.HIBER, nextStart.SLEEP})
+        Assert.Equal(3600, nextStart.INACTIV)
     End Sub
 
     <Fact>

@@ -13,6 +13,11 @@ Namespace My
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Shared Sub AutoSaveSettings(sender As Global.System.Object, e As Global.System.EventArgs)
             If My.Application.SaveMySettingsOnExit Then
+                'Mono writes a setting still at its default as an empty value, which the next start reads
+                'as "": set each setting to its own value so that this value is what is written.
+                For Each value As Global.System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
+                    value.PropertyValue = value.PropertyValue
+                Next
                 My.Settings.Save()
             End If
         End Sub
