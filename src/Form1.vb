@@ -7,14 +7,20 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Size = My.Computer.Screen.Bounds.Size
-        ' The same rule as personalize_Load: an empty path, or a picture no longer there, means the built-in one.
-        If My.Settings.Back = "" OrElse Not IO.File.Exists(My.Settings.Back) Then
-            BackgroundImage = My.Resources.LOCK
-        Else
-            BackgroundImage = Image.FromFile(My.Settings.Back)
-        End If
+        BackgroundImage = SavedPicture()
         ShowTime()
     End Sub
+
+    ''' <summary>
+    ''' The picture Back names, or the built-in one when Back is empty or its file is no longer there.
+    ''' </summary>
+    Friend Shared Function SavedPicture() As Image
+        If My.Settings.Back = "" OrElse Not IO.File.Exists(My.Settings.Back) Then
+            Return My.Resources.LOCK
+        Else
+            Return Image.FromFile(My.Settings.Back)
+        End If
+    End Function
 
     Private Sub ShowTime()
         lbl_hour.Text = TimeOfDay.Hour & ":" & Format(TimeOfDay.Minute, "00")

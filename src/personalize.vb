@@ -5,11 +5,7 @@ Public Class personalize
         lbl_date.ForeColor = Color.White
         ' 385 * 0.875 is 336.875, which rounds to 337 when stored in the integer Height.
         preview.Height = 385 * 0.875
-        If My.Settings.Back = "" OrElse Not IO.File.Exists(My.Settings.Back) Then
-            preview.BackgroundImage = My.Resources.LOCK
-        Else
-            preview.BackgroundImage = Image.FromFile(My.Settings.Back)
-        End If
+        preview.BackgroundImage = Form1.SavedPicture()
 
         ' Minutes are padded to two digits but hours are not, e.g. 9:05.
         lbl_hour.Text = TimeOfDay.Hour & ":" & Format(TimeOfDay.Minute, "00")
